@@ -20,18 +20,18 @@ Partial Public Class Form1
     Friend WithEvents gbCldBevWtrBtl As System.Windows.Forms.GroupBox
     Friend WithEvents rbCldBevWtrBtlN As System.Windows.Forms.RadioButton
     Friend WithEvents rbCldBevWtrBtlY As System.Windows.Forms.RadioButton
-    Friend WithEvents gbNorlatecDrinksTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbNorlatecDrinksTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbNorlatecDrinksTxY As System.Windows.Forms.RadioButton
-    Friend WithEvents gbNorlatecRetailTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbNorlatecRetailTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbNorlatecRetailTxY As System.Windows.Forms.RadioButton
-    Friend WithEvents gbNorlatecFoodTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbNorlatecFoodTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbNorlatecFoodTxY As System.Windows.Forms.RadioButton
-    Friend WithEvents gbQuadeviaFrshFavsTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbQuadeviaFrshFavsTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbQuadeviaFrshFavsTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbCerealityDrinksTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbCerealityDrinksTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbCerealityDrinksTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbCerealityRetailTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbCerealityRetailTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbCerealityRetailTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbCerealityFoodTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbCerealityFoodTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbCerealityFoodTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbBlimpieFrshFavsTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbBlimpieFrshFavsTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBlimpieFrshFavsTxY As System.Windows.Forms.RadioButton
     Friend WithEvents gbSunTx As System.Windows.Forms.GroupBox
     ''' <summary>
     ''' Visual Basic names are not case-sensitive, so rbSUNTxN and rbSunTxN refer to the same field.
@@ -77,15 +77,15 @@ Partial Public Class Form1
     Friend WithEvents gbOtherWaffleTx As System.Windows.Forms.GroupBox
     Friend WithEvents rbOtherWaffleTxN As System.Windows.Forms.RadioButton
     Friend WithEvents rbOtherWaffleTxY As System.Windows.Forms.RadioButton
-    Friend WithEvents gbQuadeTecFoodTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbQuadeTecFoodTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbQuadeTecFoodTxY As System.Windows.Forms.RadioButton
-    Friend WithEvents gbQuadeviaOtherTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbQuadeviaOtherTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbQuadeviaOtherTxY As System.Windows.Forms.RadioButton
-    Friend WithEvents gbQuadeviaSubsTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbQuadeviaSubsTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbQuadeviaSubsTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbSoupManFoodTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbSoupManFoodTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbSoupManFoodTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbBlimpieOtherTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbBlimpieOtherTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBlimpieOtherTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbBlimpieSubsTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbBlimpieSubsTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBlimpieSubsTxY As System.Windows.Forms.RadioButton
     Friend WithEvents gbCSAtHomeTx As System.Windows.Forms.GroupBox
     Friend WithEvents rbCSAtHomeTxN As System.Windows.Forms.RadioButton
 #End Region

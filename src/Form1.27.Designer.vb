@@ -64,7 +64,7 @@ Partial Class Form1
     Friend WithEvents SMOtherLoafBread As System.Windows.Forms.TextBox
     Friend WithEvents lblOther3Choco As System.Windows.Forms.Label
     Friend WithEvents SMOther3Choco As System.Windows.Forms.TextBox
-    Friend WithEvents lblQuadeTecOther As System.Windows.Forms.Label
+    Friend WithEvents lblSoupManOther As System.Windows.Forms.Label
     Friend WithEvents lblRiceBowlsSpecial As System.Windows.Forms.Label
     Friend WithEvents SMRiceBwlSpecialty As System.Windows.Forms.TextBox
     Friend WithEvents lblRiceBowlsSeafood As System.Windows.Forms.Label

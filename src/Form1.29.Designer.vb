@@ -28,25 +28,25 @@ Partial Class Form1
     Friend WithEvents gbCldBevCarbTx As System.Windows.Forms.GroupBox
     Friend WithEvents rbCldBevCarbTxN As System.Windows.Forms.RadioButton
     Friend WithEvents rbCldBevCarbTxY As System.Windows.Forms.RadioButton
-    Friend WithEvents lblQuadeviaBevsWater As System.Windows.Forms.Label
+    Friend WithEvents lblBlimpieBevsWater As System.Windows.Forms.Label
     Friend WithEvents BLBevWater As System.Windows.Forms.TextBox
-    Friend WithEvents lblQuadeviaBevsSoda As System.Windows.Forms.Label
+    Friend WithEvents lblBlimpieBevsSoda As System.Windows.Forms.Label
     Friend WithEvents BLBevSodaReg As System.Windows.Forms.TextBox
-    Friend WithEvents gbQuadeviaBevsWaterTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbQuadeviaBevsWaterTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbQuadeviaBevsWaterTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbBlimpieBevsWaterTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbBlimpieBevsWaterTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBlimpieBevsWaterTxY As System.Windows.Forms.RadioButton
 
-    Friend WithEvents gbQuadeviaBevsSodaTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbQuadeviaBevsSodaTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbQuadeviaBevsSodaTxY As System.Windows.Forms.RadioButton
-    Friend WithEvents gbQuadeviaBevs As System.Windows.Forms.GroupBox
+    Friend WithEvents gbBlimpieBevsSodaTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbBlimpieBevsSodaTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBlimpieBevsSodaTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbBlimpieBevs As System.Windows.Forms.GroupBox
     Friend WithEvents BLFrsFavChiliBwl As System.Windows.Forms.TextBox
-    Friend WithEvents lblQuadeviaFrshFavsChili As System.Windows.Forms.Label
+    Friend WithEvents lblBlimpieFrshFavsChili As System.Windows.Forms.Label
     Friend WithEvents BLFrsFavChiliCup As System.Windows.Forms.TextBox
-    Friend WithEvents lblQuadeviaFrshFavsBowl As System.Windows.Forms.Label
-    Friend WithEvents lblQuadeviaFrshFavsCup As System.Windows.Forms.Label
+    Friend WithEvents lblBlimpieFrshFavsBowl As System.Windows.Forms.Label
+    Friend WithEvents lblBlimpieFrshFavsCup As System.Windows.Forms.Label
     Friend WithEvents BLFrsFavSoupBwl As System.Windows.Forms.TextBox
-    Friend WithEvents lblQuadeviaFrshFavsSoup As System.Windows.Forms.Label
+    Friend WithEvents lblBlimpieFrshFavsSoup As System.Windows.Forms.Label
     Friend WithEvents BLFrsFavSoupCup As System.Windows.Forms.TextBox
     Friend WithEvents BLFavSub6inBread As System.Windows.Forms.TextBox
     Friend WithEvents lblSubsFavSub As System.Windows.Forms.Label
@@ -55,16 +55,16 @@ Partial Class Form1
     Friend WithEvents BLFavSub12inCiab As System.Windows.Forms.TextBox
     Friend WithEvents BLFavSubWrap As System.Windows.Forms.TextBox
     Friend WithEvents BLFrsFavAntipastoSld As System.Windows.Forms.TextBox
-    Friend WithEvents lblQuadeviaFrshFavsAntipasto As System.Windows.Forms.Label
+    Friend WithEvents lblBlimpieFrshFavsAntipasto As System.Windows.Forms.Label
     Friend WithEvents BLFrsFavClubSld As System.Windows.Forms.TextBox
-    Friend WithEvents lblQuadeviaFrshFavsClub As System.Windows.Forms.Label
+    Friend WithEvents lblBlimpieFrshFavsClub As System.Windows.Forms.Label
     Friend WithEvents BLFrsFavGardenSld As System.Windows.Forms.TextBox
-    Friend WithEvents lblQuadeviaFrshFavsGarden As System.Windows.Forms.Label
+    Friend WithEvents lblBlimpieFrshFavsGarden As System.Windows.Forms.Label
     Friend WithEvents BLFrsFavSoupAndSalad As System.Windows.Forms.TextBox
-    Friend WithEvents lblQuadeviaFrshFavsSoupSalad As System.Windows.Forms.Label
+    Friend WithEvents lblBlimpieFrshFavsSoupSalad As System.Windows.Forms.Label
     Friend WithEvents BLFrsFavCaesarSld As System.Windows.Forms.TextBox
-    Friend WithEvents lblQuadeviaFrshFavsCaesar As System.Windows.Forms.Label
-    Friend WithEvents gbQuadeviaFrshFavs As System.Windows.Forms.GroupBox
+    Friend WithEvents lblBlimpieFrshFavsCaesar As System.Windows.Forms.Label
+    Friend WithEvents gbBlimpieFrshFavs As System.Windows.Forms.GroupBox
     Friend WithEvents BLDeliSub6inCiab As System.Windows.Forms.TextBox
     Friend WithEvents BLSprStkSub6inCiab As System.Windows.Forms.TextBox
     Friend WithEvents BLHotSub6inCiab As System.Windows.Forms.TextBox

@@ -110,12 +110,12 @@ Partial Public Class Form1
     End Sub
 
 #Region " Windows Form Designer generated code "
-    Friend WithEvents gbQuadeviaMisc2Tx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbQuadeviaMisc2TxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbQuadeviaMisc2TxY As System.Windows.Forms.RadioButton
-    Friend WithEvents gbQuadeviaMisc1Tx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbQuadeviaMisc1TxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbQuadeviaMisc1TxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbBlimpieMisc2Tx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbBlimpieMisc2TxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBlimpieMisc2TxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbBlimpieMisc1Tx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbBlimpieMisc1TxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBlimpieMisc1TxY As System.Windows.Forms.RadioButton
     Friend WithEvents GroupBox99 As System.Windows.Forms.GroupBox
     Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
     Friend WithEvents lblCateringCondTray As System.Windows.Forms.Label

@@ -1,7 +1,7 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents gbBravoRoMisc As System.Windows.Forms.GroupBox
+    Friend WithEvents gbRckMtnMisc As System.Windows.Forms.GroupBox
     Friend WithEvents lblMiscLrgDogBone12 As System.Windows.Forms.Label
     Friend WithEvents RMMiscLrgDogBone12 As System.Windows.Forms.TextBox
     Friend WithEvents lblMiscLrgDogBone As System.Windows.Forms.Label
@@ -9,8 +9,8 @@ Partial Class Form1
     Friend WithEvents lblMiscSmlDogBone As System.Windows.Forms.Label
     Friend WithEvents RMMiscSmlDogBone As System.Windows.Forms.TextBox
     Friend WithEvents GroupBox105 As System.Windows.Forms.GroupBox
-    Friend WithEvents rbBravoRoMiscTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbBravoRoMiscTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents rbRckMtnMiscTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbRckMtnMiscTxY As System.Windows.Forms.RadioButton
     Friend WithEvents lblMiscDippOrngPeel As System.Windows.Forms.Label
     Friend WithEvents Label490 As System.Windows.Forms.Label
     Friend WithEvents RMMiscDippOrngPeel As System.Windows.Forms.TextBox
@@ -24,7 +24,7 @@ Partial Class Form1
     Friend WithEvents RMMiscCndyBar As System.Windows.Forms.TextBox
     Friend WithEvents lblMiscTrflBx As System.Windows.Forms.Label
     Friend WithEvents RMMiscTrflBx As System.Windows.Forms.TextBox
-    Friend WithEvents gbBravoRoRetail As System.Windows.Forms.GroupBox
+    Friend WithEvents gbRckMtnRetail As System.Windows.Forms.GroupBox
     Friend WithEvents lblRetailWhtRbbn As System.Windows.Forms.Label
     Friend WithEvents RMRetailWhtRbbn As System.Windows.Forms.TextBox
     Friend WithEvents lblRetailMplPcnLgs As System.Windows.Forms.Label
@@ -69,7 +69,7 @@ Partial Class Form1
     Friend WithEvents RMRetailRMMintBox As System.Windows.Forms.TextBox
     Friend WithEvents lblRetailEngToffBox As System.Windows.Forms.Label
     Friend WithEvents RMRetailEngToffBox As System.Windows.Forms.TextBox
-    Friend WithEvents gbBravoRoRetailTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbBravoRoRetailTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbBravoRoRetailTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbRckMtnRetailTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbRckMtnRetailTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbRckMtnRetailTxY As System.Windows.Forms.RadioButton
 End Class

@@ -65,9 +65,9 @@ Partial Class Form1
     Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
     Friend WithEvents GroupBox98 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox101 As System.Windows.Forms.GroupBox
-    Friend WithEvents gbQuadeviaCaterTx As System.Windows.Forms.GroupBox
-    Friend WithEvents rbQuadeviaCaterTxN As System.Windows.Forms.RadioButton
-    Friend WithEvents rbQuadeviaCaterTxY As System.Windows.Forms.RadioButton
+    Friend WithEvents gbBlimpieCaterTx As System.Windows.Forms.GroupBox
+    Friend WithEvents rbBlimpieCaterTxN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBlimpieCaterTxY As System.Windows.Forms.RadioButton
     Friend WithEvents lblCatering6ftBlst As System.Windows.Forms.Label
     Friend WithEvents BLCatr6ftBlst As System.Windows.Forms.TextBox
     Friend WithEvents lblCateringMtChTray As System.Windows.Forms.Label

@@ -387,7 +387,7 @@ Partial Class Form1
         Me.TabPage_Other.BackgroundImage = CType(resources.GetObject("TabPage_Other.BackgroundImage"), System.Drawing.Image)
         Me.TabPage_Other.Controls.Add(Me.gbOtherJellyBelly)
         Me.TabPage_Other.Controls.Add(Me.gbOtherOther)
-        Me.TabPage_Other.Controls.Add(Me.pbOtherGARVANEX)
+        Me.TabPage_Other.Controls.Add(Me.pbOtherCSC)
         Me.TabPage_Other.Controls.Add(Me.gbOtherSoup)
         Me.TabPage_Other.Controls.Add(Me.gbOtherWaffle)
         Me.TabPage_Other.Location = New System.Drawing.Point(4, 22)
@@ -782,15 +782,15 @@ Partial Class Form1
         Me.Othr_Yogurt.TabIndex = 0
         Me.Othr_Yogurt.TabStop = False
         '
-        'pbOtherGARVANEX
+        'pbOtherCSC
         '
-        Me.pbOtherGARVANEX.Image = CType(resources.GetObject("pbOtherGARVANEX.Image"), System.Drawing.Image)
-        Me.pbOtherGARVANEX.Location = New System.Drawing.Point(6, 6)
-        Me.pbOtherGARVANEX.Name = "pbOtherGARVANEX"
-        Me.pbOtherGARVANEX.Size = New System.Drawing.Size(798, 96)
-        Me.pbOtherGARVANEX.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.pbOtherGARVANEX.TabIndex = 23
-        Me.pbOtherGARVANEX.TabStop = False
+        Me.pbOtherCSC.Image = CType(resources.GetObject("pbOtherGARVANEX.Image"), System.Drawing.Image)
+        Me.pbOtherCSC.Location = New System.Drawing.Point(6, 6)
+        Me.pbOtherCSC.Name = "pbOtherGARVANEX"
+        Me.pbOtherCSC.Size = New System.Drawing.Size(798, 96)
+        Me.pbOtherCSC.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.pbOtherCSC.TabIndex = 23
+        Me.pbOtherCSC.TabStop = False
         '
         'gbOtherSoup
         '

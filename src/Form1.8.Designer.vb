@@ -6,120 +6,120 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart8()
 
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSandDaily)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSandwichesGrlVege)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSandLTO)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSandwiches3Cheese)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSandEggSld)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSandwichesTunaSld)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSandChkPan)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSandwichesFrshMozz)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSandTunaWrap)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSandwichesHamSwiss)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSandBfChkWrap)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSandwiches)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSandwichesTrky)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSandItlnPan)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSaladsAlsFav)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSoupTopping)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMLgSldCYO)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMLgSldAsianChk)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMLgSldMeditrn)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMLgSldCobb)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMLgSldChkCaesar)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMLgSldCaesar)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMLgSldSide)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblLargeSizeSalad)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMLgSldFavorite)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSaladsCYO)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMMdSldCYO)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSaladsAsianChk)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMMdSldAsianChk)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSoupMeditrn)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMMdSldMeditrn)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblCobb)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMMdSldCobb)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSaladsChkCaesar)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMMdSldChkCaesar)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSaladsCaesar)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMMdSldCaesar)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSaladsSideSalad)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMMdSldSide)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblMediumSizeSalad)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSaladsFavorite)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMMdSldFavorite)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblCmboSmoothie)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMComboSmoothie)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblCmboShake)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMComboShake)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblCmboSalad)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMComboSalad)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblCmboWrap)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMComboWrap)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblCmboPanini)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMComboPanini)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblComboItems)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblCmboSandwich)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMComboSandwich)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSoupTopping)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSoupToppingTop)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSaladAlsFav)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSoupDaily)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSpDailyCup)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSoupSpecialty)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSpSpecialtyCup)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSoupChili)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSpChiliCup)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSoupSeafood)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSpSeafoodCup)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSoupMeat)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSpMeatCup)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblCupSize)
-        Me.gbQuadeTecFood.Controls.Add(Me.lblSoupVege)
-        Me.gbQuadeTecFood.Controls.Add(Me.SMSpVegeCup)
-        Me.gbQuadeTecFood.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.gbQuadeTecFood.ForeColor = System.Drawing.Color.White
-        Me.gbQuadeTecFood.Location = New System.Drawing.Point(6, 6)
-        Me.gbQuadeTecFood.Name = "gbQuadeTecFood"
-        Me.gbQuadeTecFood.Size = New System.Drawing.Size(810, 631)
-        Me.gbQuadeTecFood.TabIndex = 0
-        Me.gbQuadeTecFood.TabStop = False
-        Me.gbQuadeTecFood.Text = "Food"
+        Me.gbSoupManFood.Controls.Add(Me.SMSandDaily)
+        Me.gbSoupManFood.Controls.Add(Me.lblSandwichesGrlVege)
+        Me.gbSoupManFood.Controls.Add(Me.SMSandLTO)
+        Me.gbSoupManFood.Controls.Add(Me.lblSandwiches3Cheese)
+        Me.gbSoupManFood.Controls.Add(Me.SMSandEggSld)
+        Me.gbSoupManFood.Controls.Add(Me.lblSandwichesTunaSld)
+        Me.gbSoupManFood.Controls.Add(Me.SMSandChkPan)
+        Me.gbSoupManFood.Controls.Add(Me.lblSandwichesFrshMozz)
+        Me.gbSoupManFood.Controls.Add(Me.SMSandTunaWrap)
+        Me.gbSoupManFood.Controls.Add(Me.lblSandwichesHamSwiss)
+        Me.gbSoupManFood.Controls.Add(Me.SMSandBfChkWrap)
+        Me.gbSoupManFood.Controls.Add(Me.lblSandwiches)
+        Me.gbSoupManFood.Controls.Add(Me.lblSandwichesTrky)
+        Me.gbSoupManFood.Controls.Add(Me.SMSandItlnPan)
+        Me.gbSoupManFood.Controls.Add(Me.lblSaladsAlsFav)
+        Me.gbSoupManFood.Controls.Add(Me.SMSoupTopping)
+        Me.gbSoupManFood.Controls.Add(Me.SMLgSldCYO)
+        Me.gbSoupManFood.Controls.Add(Me.SMLgSldAsianChk)
+        Me.gbSoupManFood.Controls.Add(Me.SMLgSldMeditrn)
+        Me.gbSoupManFood.Controls.Add(Me.SMLgSldCobb)
+        Me.gbSoupManFood.Controls.Add(Me.SMLgSldChkCaesar)
+        Me.gbSoupManFood.Controls.Add(Me.SMLgSldCaesar)
+        Me.gbSoupManFood.Controls.Add(Me.SMLgSldSide)
+        Me.gbSoupManFood.Controls.Add(Me.lblLargeSizeSalad)
+        Me.gbSoupManFood.Controls.Add(Me.SMLgSldFavorite)
+        Me.gbSoupManFood.Controls.Add(Me.lblSaladsCYO)
+        Me.gbSoupManFood.Controls.Add(Me.SMMdSldCYO)
+        Me.gbSoupManFood.Controls.Add(Me.lblSaladsAsianChk)
+        Me.gbSoupManFood.Controls.Add(Me.SMMdSldAsianChk)
+        Me.gbSoupManFood.Controls.Add(Me.lblSoupMeditrn)
+        Me.gbSoupManFood.Controls.Add(Me.SMMdSldMeditrn)
+        Me.gbSoupManFood.Controls.Add(Me.lblCobb)
+        Me.gbSoupManFood.Controls.Add(Me.SMMdSldCobb)
+        Me.gbSoupManFood.Controls.Add(Me.lblSaladsChkCaesar)
+        Me.gbSoupManFood.Controls.Add(Me.SMMdSldChkCaesar)
+        Me.gbSoupManFood.Controls.Add(Me.lblSaladsCaesar)
+        Me.gbSoupManFood.Controls.Add(Me.SMMdSldCaesar)
+        Me.gbSoupManFood.Controls.Add(Me.lblSaladsSideSalad)
+        Me.gbSoupManFood.Controls.Add(Me.SMMdSldSide)
+        Me.gbSoupManFood.Controls.Add(Me.lblMediumSizeSalad)
+        Me.gbSoupManFood.Controls.Add(Me.lblSaladsFavorite)
+        Me.gbSoupManFood.Controls.Add(Me.SMMdSldFavorite)
+        Me.gbSoupManFood.Controls.Add(Me.lblCmboSmoothie)
+        Me.gbSoupManFood.Controls.Add(Me.SMComboSmoothie)
+        Me.gbSoupManFood.Controls.Add(Me.lblCmboShake)
+        Me.gbSoupManFood.Controls.Add(Me.SMComboShake)
+        Me.gbSoupManFood.Controls.Add(Me.lblCmboSalad)
+        Me.gbSoupManFood.Controls.Add(Me.SMComboSalad)
+        Me.gbSoupManFood.Controls.Add(Me.lblCmboWrap)
+        Me.gbSoupManFood.Controls.Add(Me.SMComboWrap)
+        Me.gbSoupManFood.Controls.Add(Me.lblCmboPanini)
+        Me.gbSoupManFood.Controls.Add(Me.SMComboPanini)
+        Me.gbSoupManFood.Controls.Add(Me.lblComboItems)
+        Me.gbSoupManFood.Controls.Add(Me.lblCmboSandwich)
+        Me.gbSoupManFood.Controls.Add(Me.SMComboSandwich)
+        Me.gbSoupManFood.Controls.Add(Me.lblSoupTopping)
+        Me.gbSoupManFood.Controls.Add(Me.lblSoupToppingTop)
+        Me.gbSoupManFood.Controls.Add(Me.SMSaladAlsFav)
+        Me.gbSoupManFood.Controls.Add(Me.lblSoupDaily)
+        Me.gbSoupManFood.Controls.Add(Me.SMSpDailyCup)
+        Me.gbSoupManFood.Controls.Add(Me.lblSoupSpecialty)
+        Me.gbSoupManFood.Controls.Add(Me.SMSpSpecialtyCup)
+        Me.gbSoupManFood.Controls.Add(Me.lblSoupChili)
+        Me.gbSoupManFood.Controls.Add(Me.SMSpChiliCup)
+        Me.gbSoupManFood.Controls.Add(Me.lblSoupSeafood)
+        Me.gbSoupManFood.Controls.Add(Me.SMSpSeafoodCup)
+        Me.gbSoupManFood.Controls.Add(Me.lblSoupMeat)
+        Me.gbSoupManFood.Controls.Add(Me.SMSpMeatCup)
+        Me.gbSoupManFood.Controls.Add(Me.lblCupSize)
+        Me.gbSoupManFood.Controls.Add(Me.lblSoupVege)
+        Me.gbSoupManFood.Controls.Add(Me.SMSpVegeCup)
+        Me.gbSoupManFood.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.gbSoupManFood.ForeColor = System.Drawing.Color.White
+        Me.gbSoupManFood.Location = New System.Drawing.Point(6, 6)
+        Me.gbSoupManFood.Name = "gbQuadeTecFood"
+        Me.gbSoupManFood.Size = New System.Drawing.Size(810, 631)
+        Me.gbSoupManFood.TabIndex = 0
+        Me.gbSoupManFood.TabStop = False
+        Me.gbSoupManFood.Text = "Food"
         '
-        'gbQuadeTecFoodTx
+        'gbSoupManFoodTx
         '
-        Me.gbQuadeTecFoodTx.BackColor = System.Drawing.Color.Black
-        Me.gbQuadeTecFoodTx.Controls.Add(Me.rbQuadeTecFoodTxN)
-        Me.gbQuadeTecFoodTx.Controls.Add(Me.rbQuadeTecFoodTxY)
-        Me.gbQuadeTecFoodTx.ForeColor = System.Drawing.Color.DeepSkyBlue
-        Me.gbQuadeTecFoodTx.Location = New System.Drawing.Point(6, 581)
-        Me.gbQuadeTecFoodTx.Name = "gbQuadeTecFoodTx"
-        Me.gbQuadeTecFoodTx.Size = New System.Drawing.Size(241, 44)
-        Me.gbQuadeTecFoodTx.TabIndex = 99
-        Me.gbQuadeTecFoodTx.TabStop = False
-        Me.gbQuadeTecFoodTx.Text = "Can this group ever be taxed?"
+        Me.gbSoupManFoodTx.BackColor = System.Drawing.Color.Black
+        Me.gbSoupManFoodTx.Controls.Add(Me.rbSoupManFoodTxN)
+        Me.gbSoupManFoodTx.Controls.Add(Me.rbSoupManFoodTxY)
+        Me.gbSoupManFoodTx.ForeColor = System.Drawing.Color.DeepSkyBlue
+        Me.gbSoupManFoodTx.Location = New System.Drawing.Point(6, 581)
+        Me.gbSoupManFoodTx.Name = "gbQuadeTecFoodTx"
+        Me.gbSoupManFoodTx.Size = New System.Drawing.Size(241, 44)
+        Me.gbSoupManFoodTx.TabIndex = 99
+        Me.gbSoupManFoodTx.TabStop = False
+        Me.gbSoupManFoodTx.Text = "Can this group ever be taxed?"
         '
-        'rbQuadeTecFoodTxN
+        'rbSoupManFoodTxN
         '
-        Me.rbQuadeTecFoodTxN.AutoSize = True
-        Me.rbQuadeTecFoodTxN.Location = New System.Drawing.Point(45, 15)
-        Me.rbQuadeTecFoodTxN.Name = "rbQuadeTecFoodTxN"
-        Me.rbQuadeTecFoodTxN.Size = New System.Drawing.Size(34, 17)
-        Me.rbQuadeTecFoodTxN.TabIndex = 1
-        Me.rbQuadeTecFoodTxN.TabStop = True
-        Me.rbQuadeTecFoodTxN.Text = "N"
-        Me.rbQuadeTecFoodTxN.UseVisualStyleBackColor = True
+        Me.rbSoupManFoodTxN.AutoSize = True
+        Me.rbSoupManFoodTxN.Location = New System.Drawing.Point(45, 15)
+        Me.rbSoupManFoodTxN.Name = "rbQuadeTecFoodTxN"
+        Me.rbSoupManFoodTxN.Size = New System.Drawing.Size(34, 17)
+        Me.rbSoupManFoodTxN.TabIndex = 1
+        Me.rbSoupManFoodTxN.TabStop = True
+        Me.rbSoupManFoodTxN.Text = "N"
+        Me.rbSoupManFoodTxN.UseVisualStyleBackColor = True
         '
-        'rbQuadeTecFoodTxY
+        'rbSoupManFoodTxY
         '
-        Me.rbQuadeTecFoodTxY.AutoSize = True
-        Me.rbQuadeTecFoodTxY.Location = New System.Drawing.Point(6, 15)
-        Me.rbQuadeTecFoodTxY.Name = "rbQuadeTecFoodTxY"
-        Me.rbQuadeTecFoodTxY.Size = New System.Drawing.Size(33, 17)
-        Me.rbQuadeTecFoodTxY.TabIndex = 0
-        Me.rbQuadeTecFoodTxY.TabStop = True
-        Me.rbQuadeTecFoodTxY.Text = "Y"
-        Me.rbQuadeTecFoodTxY.UseVisualStyleBackColor = True
+        Me.rbSoupManFoodTxY.AutoSize = True
+        Me.rbSoupManFoodTxY.Location = New System.Drawing.Point(6, 15)
+        Me.rbSoupManFoodTxY.Name = "rbQuadeTecFoodTxY"
+        Me.rbSoupManFoodTxY.Size = New System.Drawing.Size(33, 17)
+        Me.rbSoupManFoodTxY.TabIndex = 0
+        Me.rbSoupManFoodTxY.TabStop = True
+        Me.rbSoupManFoodTxY.Text = "Y"
+        Me.rbSoupManFoodTxY.UseVisualStyleBackColor = True
         '
         'lblSalads
         '
@@ -305,155 +305,155 @@ Partial Class Form1
         Me.SMSpVegeBwl.Size = New System.Drawing.Size(77, 20)
         Me.SMSpVegeBwl.TabIndex = 6
         '
-        'gbQuadeTecSodaTx
+        'gbSoupManSodaTx
         '
-        Me.gbQuadeTecSodaTx.BackColor = System.Drawing.Color.Black
-        Me.gbQuadeTecSodaTx.Controls.Add(Me.rbQuadeTecSodaTxN)
-        Me.gbQuadeTecSodaTx.Controls.Add(Me.rbQuadeTecSodaTxY)
-        Me.gbQuadeTecSodaTx.ForeColor = System.Drawing.Color.DeepSkyBlue
-        Me.gbQuadeTecSodaTx.Location = New System.Drawing.Point(720, 587)
-        Me.gbQuadeTecSodaTx.Name = "gbQuadeTecSodaTx"
-        Me.gbQuadeTecSodaTx.Size = New System.Drawing.Size(84, 38)
-        Me.gbQuadeTecSodaTx.TabIndex = 204
-        Me.gbQuadeTecSodaTx.TabStop = False
-        Me.gbQuadeTecSodaTx.Text = "Taxed?"
+        Me.gbSoupManSodaTx.BackColor = System.Drawing.Color.Black
+        Me.gbSoupManSodaTx.Controls.Add(Me.rbSoupManSodaTxN)
+        Me.gbSoupManSodaTx.Controls.Add(Me.rbSoupManSodaTxY)
+        Me.gbSoupManSodaTx.ForeColor = System.Drawing.Color.DeepSkyBlue
+        Me.gbSoupManSodaTx.Location = New System.Drawing.Point(720, 587)
+        Me.gbSoupManSodaTx.Name = "gbQuadeTecSodaTx"
+        Me.gbSoupManSodaTx.Size = New System.Drawing.Size(84, 38)
+        Me.gbSoupManSodaTx.TabIndex = 204
+        Me.gbSoupManSodaTx.TabStop = False
+        Me.gbSoupManSodaTx.Text = "Taxed?"
         '
-        'rbQuadeTecSodaTxN
+        'rbSoupManSodaTxN
         '
-        Me.rbQuadeTecSodaTxN.AutoSize = True
-        Me.rbQuadeTecSodaTxN.Location = New System.Drawing.Point(45, 15)
-        Me.rbQuadeTecSodaTxN.Name = "rbQuadeTecSodaTxN"
-        Me.rbQuadeTecSodaTxN.Size = New System.Drawing.Size(34, 17)
-        Me.rbQuadeTecSodaTxN.TabIndex = 1
-        Me.rbQuadeTecSodaTxN.TabStop = True
-        Me.rbQuadeTecSodaTxN.Text = "N"
-        Me.rbQuadeTecSodaTxN.UseVisualStyleBackColor = True
+        Me.rbSoupManSodaTxN.AutoSize = True
+        Me.rbSoupManSodaTxN.Location = New System.Drawing.Point(45, 15)
+        Me.rbSoupManSodaTxN.Name = "rbQuadeTecSodaTxN"
+        Me.rbSoupManSodaTxN.Size = New System.Drawing.Size(34, 17)
+        Me.rbSoupManSodaTxN.TabIndex = 1
+        Me.rbSoupManSodaTxN.TabStop = True
+        Me.rbSoupManSodaTxN.Text = "N"
+        Me.rbSoupManSodaTxN.UseVisualStyleBackColor = True
         '
-        'rbQuadeTecSodaTxY
+        'rbSoupManSodaTxY
         '
-        Me.rbQuadeTecSodaTxY.AutoSize = True
-        Me.rbQuadeTecSodaTxY.Location = New System.Drawing.Point(6, 15)
-        Me.rbQuadeTecSodaTxY.Name = "rbQuadeTecSodaTxY"
-        Me.rbQuadeTecSodaTxY.Size = New System.Drawing.Size(33, 17)
-        Me.rbQuadeTecSodaTxY.TabIndex = 0
-        Me.rbQuadeTecSodaTxY.TabStop = True
-        Me.rbQuadeTecSodaTxY.Text = "Y"
-        Me.rbQuadeTecSodaTxY.UseVisualStyleBackColor = True
+        Me.rbSoupManSodaTxY.AutoSize = True
+        Me.rbSoupManSodaTxY.Location = New System.Drawing.Point(6, 15)
+        Me.rbSoupManSodaTxY.Name = "rbQuadeTecSodaTxY"
+        Me.rbSoupManSodaTxY.Size = New System.Drawing.Size(33, 17)
+        Me.rbSoupManSodaTxY.TabIndex = 0
+        Me.rbSoupManSodaTxY.TabStop = True
+        Me.rbSoupManSodaTxY.Text = "Y"
+        Me.rbSoupManSodaTxY.UseVisualStyleBackColor = True
         '
-        'gbQuadeTecLmnAdeTx
+        'gbSoupManLmnAdeTx
         '
-        Me.gbQuadeTecLmnAdeTx.BackColor = System.Drawing.Color.Black
-        Me.gbQuadeTecLmnAdeTx.Controls.Add(Me.rbQuadeTecLmnAdeTxN)
-        Me.gbQuadeTecLmnAdeTx.Controls.Add(Me.rbQuadeTecLmnAdeTxY)
-        Me.gbQuadeTecLmnAdeTx.ForeColor = System.Drawing.Color.DeepSkyBlue
-        Me.gbQuadeTecLmnAdeTx.Location = New System.Drawing.Point(720, 543)
-        Me.gbQuadeTecLmnAdeTx.Name = "gbQuadeTecLmnAdeTx"
-        Me.gbQuadeTecLmnAdeTx.Size = New System.Drawing.Size(84, 38)
-        Me.gbQuadeTecLmnAdeTx.TabIndex = 203
-        Me.gbQuadeTecLmnAdeTx.TabStop = False
-        Me.gbQuadeTecLmnAdeTx.Text = "Taxed?"
+        Me.gbSoupManLmnAdeTx.BackColor = System.Drawing.Color.Black
+        Me.gbSoupManLmnAdeTx.Controls.Add(Me.rbSoupManLmnAdeTxN)
+        Me.gbSoupManLmnAdeTx.Controls.Add(Me.rbSoupManLmnAdeTxY)
+        Me.gbSoupManLmnAdeTx.ForeColor = System.Drawing.Color.DeepSkyBlue
+        Me.gbSoupManLmnAdeTx.Location = New System.Drawing.Point(720, 543)
+        Me.gbSoupManLmnAdeTx.Name = "gbQuadeTecLmnAdeTx"
+        Me.gbSoupManLmnAdeTx.Size = New System.Drawing.Size(84, 38)
+        Me.gbSoupManLmnAdeTx.TabIndex = 203
+        Me.gbSoupManLmnAdeTx.TabStop = False
+        Me.gbSoupManLmnAdeTx.Text = "Taxed?"
         '
-        'rbQuadeTecLmnAdeTxN
+        'rbSoupManLmnAdeTxN
         '
-        Me.rbQuadeTecLmnAdeTxN.AutoSize = True
-        Me.rbQuadeTecLmnAdeTxN.Location = New System.Drawing.Point(45, 15)
-        Me.rbQuadeTecLmnAdeTxN.Name = "rbQuadeTecLmnAdeTxN"
-        Me.rbQuadeTecLmnAdeTxN.Size = New System.Drawing.Size(34, 17)
-        Me.rbQuadeTecLmnAdeTxN.TabIndex = 1
-        Me.rbQuadeTecLmnAdeTxN.TabStop = True
-        Me.rbQuadeTecLmnAdeTxN.Text = "N"
-        Me.rbQuadeTecLmnAdeTxN.UseVisualStyleBackColor = True
+        Me.rbSoupManLmnAdeTxN.AutoSize = True
+        Me.rbSoupManLmnAdeTxN.Location = New System.Drawing.Point(45, 15)
+        Me.rbSoupManLmnAdeTxN.Name = "rbQuadeTecLmnAdeTxN"
+        Me.rbSoupManLmnAdeTxN.Size = New System.Drawing.Size(34, 17)
+        Me.rbSoupManLmnAdeTxN.TabIndex = 1
+        Me.rbSoupManLmnAdeTxN.TabStop = True
+        Me.rbSoupManLmnAdeTxN.Text = "N"
+        Me.rbSoupManLmnAdeTxN.UseVisualStyleBackColor = True
         '
-        'rbQuadeTecLmnAdeTxY
+        'rbSoupManLmnAdeTxY
         '
-        Me.rbQuadeTecLmnAdeTxY.AutoSize = True
-        Me.rbQuadeTecLmnAdeTxY.Location = New System.Drawing.Point(6, 15)
-        Me.rbQuadeTecLmnAdeTxY.Name = "rbQuadeTecLmnAdeTxY"
-        Me.rbQuadeTecLmnAdeTxY.Size = New System.Drawing.Size(33, 17)
-        Me.rbQuadeTecLmnAdeTxY.TabIndex = 0
-        Me.rbQuadeTecLmnAdeTxY.TabStop = True
-        Me.rbQuadeTecLmnAdeTxY.Text = "Y"
-        Me.rbQuadeTecLmnAdeTxY.UseVisualStyleBackColor = True
+        Me.rbSoupManLmnAdeTxY.AutoSize = True
+        Me.rbSoupManLmnAdeTxY.Location = New System.Drawing.Point(6, 15)
+        Me.rbSoupManLmnAdeTxY.Name = "rbQuadeTecLmnAdeTxY"
+        Me.rbSoupManLmnAdeTxY.Size = New System.Drawing.Size(33, 17)
+        Me.rbSoupManLmnAdeTxY.TabIndex = 0
+        Me.rbSoupManLmnAdeTxY.TabStop = True
+        Me.rbSoupManLmnAdeTxY.Text = "Y"
+        Me.rbSoupManLmnAdeTxY.UseVisualStyleBackColor = True
         '
-        'gbQuadeTecHotTTx
+        'gbSoupManHotTTx
         '
-        Me.gbQuadeTecHotTTx.BackColor = System.Drawing.Color.Black
-        Me.gbQuadeTecHotTTx.Controls.Add(Me.rbQuadeTecHotTTxN)
-        Me.gbQuadeTecHotTTx.Controls.Add(Me.rbQuadeTecHotTTxY)
-        Me.gbQuadeTecHotTTx.ForeColor = System.Drawing.Color.DeepSkyBlue
-        Me.gbQuadeTecHotTTx.Location = New System.Drawing.Point(470, 586)
-        Me.gbQuadeTecHotTTx.Name = "gbQuadeTecHotTTx"
-        Me.gbQuadeTecHotTTx.Size = New System.Drawing.Size(84, 38)
-        Me.gbQuadeTecHotTTx.TabIndex = 202
-        Me.gbQuadeTecHotTTx.TabStop = False
-        Me.gbQuadeTecHotTTx.Text = "Taxed?"
+        Me.gbSoupManHotTTx.BackColor = System.Drawing.Color.Black
+        Me.gbSoupManHotTTx.Controls.Add(Me.rbSoupManHotTTxN)
+        Me.gbSoupManHotTTx.Controls.Add(Me.rbSoupManHotTTxY)
+        Me.gbSoupManHotTTx.ForeColor = System.Drawing.Color.DeepSkyBlue
+        Me.gbSoupManHotTTx.Location = New System.Drawing.Point(470, 586)
+        Me.gbSoupManHotTTx.Name = "gbQuadeTecHotTTx"
+        Me.gbSoupManHotTTx.Size = New System.Drawing.Size(84, 38)
+        Me.gbSoupManHotTTx.TabIndex = 202
+        Me.gbSoupManHotTTx.TabStop = False
+        Me.gbSoupManHotTTx.Text = "Taxed?"
         '
-        'rbQuadeTecHotTTxN
+        'rbSoupManHotTTxN
         '
-        Me.rbQuadeTecHotTTxN.AutoSize = True
-        Me.rbQuadeTecHotTTxN.Location = New System.Drawing.Point(45, 15)
-        Me.rbQuadeTecHotTTxN.Name = "rbQuadeTecHotTTxN"
-        Me.rbQuadeTecHotTTxN.Size = New System.Drawing.Size(34, 17)
-        Me.rbQuadeTecHotTTxN.TabIndex = 1
-        Me.rbQuadeTecHotTTxN.TabStop = True
-        Me.rbQuadeTecHotTTxN.Text = "N"
-        Me.rbQuadeTecHotTTxN.UseVisualStyleBackColor = True
+        Me.rbSoupManHotTTxN.AutoSize = True
+        Me.rbSoupManHotTTxN.Location = New System.Drawing.Point(45, 15)
+        Me.rbSoupManHotTTxN.Name = "rbQuadeTecHotTTxN"
+        Me.rbSoupManHotTTxN.Size = New System.Drawing.Size(34, 17)
+        Me.rbSoupManHotTTxN.TabIndex = 1
+        Me.rbSoupManHotTTxN.TabStop = True
+        Me.rbSoupManHotTTxN.Text = "N"
+        Me.rbSoupManHotTTxN.UseVisualStyleBackColor = True
         '
-        'rbQuadeTecHotTTxY
+        'rbSoupManHotTTxY
         '
-        Me.rbQuadeTecHotTTxY.AutoSize = True
-        Me.rbQuadeTecHotTTxY.Location = New System.Drawing.Point(6, 15)
-        Me.rbQuadeTecHotTTxY.Name = "rbQuadeTecHotTTxY"
-        Me.rbQuadeTecHotTTxY.Size = New System.Drawing.Size(33, 17)
-        Me.rbQuadeTecHotTTxY.TabIndex = 0
-        Me.rbQuadeTecHotTTxY.TabStop = True
-        Me.rbQuadeTecHotTTxY.Text = "Y"
-        Me.rbQuadeTecHotTTxY.UseVisualStyleBackColor = True
+        Me.rbSoupManHotTTxY.AutoSize = True
+        Me.rbSoupManHotTTxY.Location = New System.Drawing.Point(6, 15)
+        Me.rbSoupManHotTTxY.Name = "rbQuadeTecHotTTxY"
+        Me.rbSoupManHotTTxY.Size = New System.Drawing.Size(33, 17)
+        Me.rbSoupManHotTTxY.TabIndex = 0
+        Me.rbSoupManHotTTxY.TabStop = True
+        Me.rbSoupManHotTTxY.Text = "Y"
+        Me.rbSoupManHotTTxY.UseVisualStyleBackColor = True
         '
-        'gbQuadeTecCldTTx
+        'gbSoupManCldTTx
         '
-        Me.gbQuadeTecCldTTx.BackColor = System.Drawing.Color.Black
-        Me.gbQuadeTecCldTTx.Controls.Add(Me.rbQuadeTecCldTTxN)
-        Me.gbQuadeTecCldTTx.Controls.Add(Me.rbQuadeTecCldTTxY)
-        Me.gbQuadeTecCldTTx.ForeColor = System.Drawing.Color.DeepSkyBlue
-        Me.gbQuadeTecCldTTx.Location = New System.Drawing.Point(470, 542)
-        Me.gbQuadeTecCldTTx.Name = "gbQuadeTecCldTTx"
-        Me.gbQuadeTecCldTTx.Size = New System.Drawing.Size(84, 38)
-        Me.gbQuadeTecCldTTx.TabIndex = 201
-        Me.gbQuadeTecCldTTx.TabStop = False
-        Me.gbQuadeTecCldTTx.Text = "Taxed?"
+        Me.gbSoupManCldTTx.BackColor = System.Drawing.Color.Black
+        Me.gbSoupManCldTTx.Controls.Add(Me.rbSoupManCldTTxN)
+        Me.gbSoupManCldTTx.Controls.Add(Me.rbSoupManCldTTxY)
+        Me.gbSoupManCldTTx.ForeColor = System.Drawing.Color.DeepSkyBlue
+        Me.gbSoupManCldTTx.Location = New System.Drawing.Point(470, 542)
+        Me.gbSoupManCldTTx.Name = "gbQuadeTecCldTTx"
+        Me.gbSoupManCldTTx.Size = New System.Drawing.Size(84, 38)
+        Me.gbSoupManCldTTx.TabIndex = 201
+        Me.gbSoupManCldTTx.TabStop = False
+        Me.gbSoupManCldTTx.Text = "Taxed?"
         '
-        'rbQuadeTecCldTTxN
+        'rbSoupManCldTTxN
         '
-        Me.rbQuadeTecCldTTxN.AutoSize = True
-        Me.rbQuadeTecCldTTxN.Location = New System.Drawing.Point(45, 15)
-        Me.rbQuadeTecCldTTxN.Name = "rbQuadeTecCldTTxN"
-        Me.rbQuadeTecCldTTxN.Size = New System.Drawing.Size(34, 17)
-        Me.rbQuadeTecCldTTxN.TabIndex = 1
-        Me.rbQuadeTecCldTTxN.TabStop = True
-        Me.rbQuadeTecCldTTxN.Text = "N"
-        Me.rbQuadeTecCldTTxN.UseVisualStyleBackColor = True
+        Me.rbSoupManCldTTxN.AutoSize = True
+        Me.rbSoupManCldTTxN.Location = New System.Drawing.Point(45, 15)
+        Me.rbSoupManCldTTxN.Name = "rbQuadeTecCldTTxN"
+        Me.rbSoupManCldTTxN.Size = New System.Drawing.Size(34, 17)
+        Me.rbSoupManCldTTxN.TabIndex = 1
+        Me.rbSoupManCldTTxN.TabStop = True
+        Me.rbSoupManCldTTxN.Text = "N"
+        Me.rbSoupManCldTTxN.UseVisualStyleBackColor = True
         '
-        'rbQuadeTecCldTTxY
+        'rbSoupManCldTTxY
         '
-        Me.rbQuadeTecCldTTxY.AutoSize = True
-        Me.rbQuadeTecCldTTxY.Location = New System.Drawing.Point(6, 15)
-        Me.rbQuadeTecCldTTxY.Name = "rbQuadeTecCldTTxY"
-        Me.rbQuadeTecCldTTxY.Size = New System.Drawing.Size(33, 17)
-        Me.rbQuadeTecCldTTxY.TabIndex = 0
-        Me.rbQuadeTecCldTTxY.TabStop = True
-        Me.rbQuadeTecCldTTxY.Text = "Y"
-        Me.rbQuadeTecCldTTxY.UseVisualStyleBackColor = True
+        Me.rbSoupManCldTTxY.AutoSize = True
+        Me.rbSoupManCldTTxY.Location = New System.Drawing.Point(6, 15)
+        Me.rbSoupManCldTTxY.Name = "rbQuadeTecCldTTxY"
+        Me.rbSoupManCldTTxY.Size = New System.Drawing.Size(33, 17)
+        Me.rbSoupManCldTTxY.TabIndex = 0
+        Me.rbSoupManCldTTxY.TabStop = True
+        Me.rbSoupManCldTTxY.Text = "Y"
+        Me.rbSoupManCldTTxY.UseVisualStyleBackColor = True
         '
-        'lblQuadeTecBevSoda
+        'lblSoupManBevSoda
         '
-        Me.lblQuadeTecBevSoda.AutoSize = True
-        Me.lblQuadeTecBevSoda.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblQuadeTecBevSoda.Location = New System.Drawing.Point(566, 600)
-        Me.lblQuadeTecBevSoda.Name = "lblQuadeTecBevSoda"
-        Me.lblQuadeTecBevSoda.Size = New System.Drawing.Size(36, 13)
-        Me.lblQuadeTecBevSoda.TabIndex = 207
-        Me.lblQuadeTecBevSoda.Text = "Soda"
+        Me.lblSoupManBevSoda.AutoSize = True
+        Me.lblSoupManBevSoda.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSoupManBevSoda.Location = New System.Drawing.Point(566, 600)
+        Me.lblSoupManBevSoda.Name = "lblQuadeTecBevSoda"
+        Me.lblSoupManBevSoda.Size = New System.Drawing.Size(36, 13)
+        Me.lblSoupManBevSoda.TabIndex = 207
+        Me.lblSoupManBevSoda.Text = "Soda"
         '
         'SMBevSoda
         '
@@ -462,15 +462,15 @@ Partial Class Form1
         Me.SMBevSoda.Size = New System.Drawing.Size(77, 20)
         Me.SMBevSoda.TabIndex = 107
         '
-        'lblQuadeTecBevLmnAde
+        'lblSoupManBevLmnAde
         '
-        Me.lblQuadeTecBevLmnAde.AutoSize = True
-        Me.lblQuadeTecBevLmnAde.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblQuadeTecBevLmnAde.Location = New System.Drawing.Point(566, 556)
-        Me.lblQuadeTecBevLmnAde.Name = "lblQuadeTecBevLmnAde"
-        Me.lblQuadeTecBevLmnAde.Size = New System.Drawing.Size(65, 13)
-        Me.lblQuadeTecBevLmnAde.TabIndex = 205
-        Me.lblQuadeTecBevLmnAde.Text = "Lemonade"
+        Me.lblSoupManBevLmnAde.AutoSize = True
+        Me.lblSoupManBevLmnAde.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSoupManBevLmnAde.Location = New System.Drawing.Point(566, 556)
+        Me.lblSoupManBevLmnAde.Name = "lblQuadeTecBevLmnAde"
+        Me.lblSoupManBevLmnAde.Size = New System.Drawing.Size(65, 13)
+        Me.lblSoupManBevLmnAde.TabIndex = 205
+        Me.lblSoupManBevLmnAde.Text = "Lemonade"
         '
         'SMBevLmnAde
         '
@@ -479,15 +479,15 @@ Partial Class Form1
         Me.SMBevLmnAde.Size = New System.Drawing.Size(77, 20)
         Me.SMBevLmnAde.TabIndex = 105
         '
-        'lblQuadeTecBevHotTea
+        'lblSoupManBevHotTea
         '
-        Me.lblQuadeTecBevHotTea.AutoSize = True
-        Me.lblQuadeTecBevHotTea.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblQuadeTecBevHotTea.Location = New System.Drawing.Point(323, 599)
-        Me.lblQuadeTecBevHotTea.Name = "lblQuadeTecBevHotTea"
-        Me.lblQuadeTecBevHotTea.Size = New System.Drawing.Size(53, 13)
-        Me.lblQuadeTecBevHotTea.TabIndex = 203
-        Me.lblQuadeTecBevHotTea.Text = "Hot Tea"
+        Me.lblSoupManBevHotTea.AutoSize = True
+        Me.lblSoupManBevHotTea.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSoupManBevHotTea.Location = New System.Drawing.Point(323, 599)
+        Me.lblSoupManBevHotTea.Name = "lblQuadeTecBevHotTea"
+        Me.lblSoupManBevHotTea.Size = New System.Drawing.Size(53, 13)
+        Me.lblSoupManBevHotTea.TabIndex = 203
+        Me.lblSoupManBevHotTea.Text = "Hot Tea"
         '
         'SMBevHotTea
         '
@@ -496,15 +496,15 @@ Partial Class Form1
         Me.SMBevHotTea.Size = New System.Drawing.Size(77, 20)
         Me.SMBevHotTea.TabIndex = 103
         '
-        'lblQuadeTecBevCldTea
+        'lblSoupManBevCldTea
         '
-        Me.lblQuadeTecBevCldTea.AutoSize = True
-        Me.lblQuadeTecBevCldTea.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblQuadeTecBevCldTea.Location = New System.Drawing.Point(323, 555)
-        Me.lblQuadeTecBevCldTea.Name = "lblQuadeTecBevCldTea"
-        Me.lblQuadeTecBevCldTea.Size = New System.Drawing.Size(58, 13)
-        Me.lblQuadeTecBevCldTea.TabIndex = 201
-        Me.lblQuadeTecBevCldTea.Text = "Cold Tea"
+        Me.lblSoupManBevCldTea.AutoSize = True
+        Me.lblSoupManBevCldTea.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSoupManBevCldTea.Location = New System.Drawing.Point(323, 555)
+        Me.lblSoupManBevCldTea.Name = "lblQuadeTecBevCldTea"
+        Me.lblSoupManBevCldTea.Size = New System.Drawing.Size(58, 13)
+        Me.lblSoupManBevCldTea.TabIndex = 201
+        Me.lblSoupManBevCldTea.Text = "Cold Tea"
         '
         'SMBevCldTea
         '
@@ -513,16 +513,16 @@ Partial Class Form1
         Me.SMBevCldTea.Size = New System.Drawing.Size(77, 20)
         Me.SMBevCldTea.TabIndex = 101
         '
-        'lblQuadeTecBeverages
+        'lblSoupManBeverages
         '
-        Me.lblQuadeTecBeverages.AutoSize = True
-        Me.lblQuadeTecBeverages.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblQuadeTecBeverages.ForeColor = System.Drawing.Color.Yellow
-        Me.lblQuadeTecBeverages.Location = New System.Drawing.Point(388, 534)
-        Me.lblQuadeTecBeverages.Name = "lblQuadeTecBeverages"
-        Me.lblQuadeTecBeverages.Size = New System.Drawing.Size(67, 13)
-        Me.lblQuadeTecBeverages.TabIndex = 199
-        Me.lblQuadeTecBeverages.Text = "Beverages"
+        Me.lblSoupManBeverages.AutoSize = True
+        Me.lblSoupManBeverages.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSoupManBeverages.ForeColor = System.Drawing.Color.Yellow
+        Me.lblSoupManBeverages.Location = New System.Drawing.Point(388, 534)
+        Me.lblSoupManBeverages.Name = "lblQuadeTecBeverages"
+        Me.lblSoupManBeverages.Size = New System.Drawing.Size(67, 13)
+        Me.lblSoupManBeverages.TabIndex = 199
+        Me.lblSoupManBeverages.Text = "Beverages"
         '
         'lblOtherFruit
         '
@@ -575,16 +575,16 @@ Partial Class Form1
         Me.SMOther3Choco.Size = New System.Drawing.Size(77, 20)
         Me.SMOther3Choco.TabIndex = 31
         '
-        'lblQuadeTecOther
+        'lblSoupManOther
         '
-        Me.lblQuadeTecOther.AutoSize = True
-        Me.lblQuadeTecOther.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblQuadeTecOther.ForeColor = System.Drawing.Color.Yellow
-        Me.lblQuadeTecOther.Location = New System.Drawing.Point(10, 445)
-        Me.lblQuadeTecOther.Name = "lblQuadeTecOther"
-        Me.lblQuadeTecOther.Size = New System.Drawing.Size(38, 13)
-        Me.lblQuadeTecOther.TabIndex = 192
-        Me.lblQuadeTecOther.Text = "Other"
+        Me.lblSoupManOther.AutoSize = True
+        Me.lblSoupManOther.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSoupManOther.ForeColor = System.Drawing.Color.Yellow
+        Me.lblSoupManOther.Location = New System.Drawing.Point(10, 445)
+        Me.lblSoupManOther.Name = "lblQuadeTecOther"
+        Me.lblSoupManOther.Size = New System.Drawing.Size(38, 13)
+        Me.lblSoupManOther.TabIndex = 192
+        Me.lblSoupManOther.Text = "Other"
         '
         'lblRiceBowlsSpecial
         '
