@@ -35,6 +35,14 @@ Partial Public Class Form1
         InitializeComponent()
     End Sub
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        InitializeStatusBar()
+        GetStoreID()
+        GetRegisterType()
+        GetLayout()
+        Label167.Text = String.Format(Label167.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
+    End Sub
+
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -16,4 +16,20 @@ Public Class FormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LoadReadsStoreRegisterAndLayoutAndShowsStatusBarAndVersion()
+        Using server As BackOfficeServer = BackOffice.Start(), form As New Form1
+            form.Show()
+            Application.DoEvents()
+            Dim log As String = BackOffice.LogText()
+            Assert.Contains("Store #: 1234", log)
+            Assert.Contains("Protocol #: 11", log)
+            Assert.Contains("Layout: STORE1234.LAY", log)
+            Assert.Same(form, form.StatusBar.Parent)
+            Assert.Equal(form.ClientSize.Height, form.StatusBar.Bottom)
+            Assert.True(form.StatusBar.Top >= form.Button_Exit.Bottom)
+            Assert.Equal("Version 1.00", form.Label167.Text)
+        End Using
+    End Sub
+
 End Class
