@@ -261,6 +261,25 @@ Partial Public Class Form1
         Err.Clear()
     End Sub
 
+    Public Sub GetDesc(ByVal plu_nPLU)
+        Try
+            myConnection.open()
+            Dim desccmd As New SqlClient.SqlCommand("SELECT plu_sDescription FROM PLU Where PLU_NPLU = @plu", myConnection)
+            desccmd.Parameters.AddWithValue("@plu", plu_nPLU)
+            Dim reader9 As SqlClient.SqlDataReader
+            reader9 = desccmd.ExecuteReader
+            While reader9.Read
+                Desc = reader9("plu_sDescription").ToString
+            End While
+            UpdateLog("Original Description for PLU #: " & plu_nPLU & " was " & Desc)
+            reader9.Close()
+            myConnection.Close()
+        Catch ex As Exception
+            MessageBox.Show("An error occured during Description retrieval.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        End Try
+        Err.Clear()
+    End Sub
+
 #End Region
 
 #Region "Modify Data"
@@ -303,6 +322,43 @@ Partial Public Class Form1
         UpdateLog("Updating Tax for PLU's from " & plu_nPLUFirst & " to PLU's " & plu_nPLULast & " to " & Taxable)
 
 
+    End Sub
+
+#End Region
+
+#Region "Modify Price and Description Data"
+
+    ''' <summary>
+    ''' Only price level 1 is written, as GetPrice reads it.
+    ''' </summary>
+    Public Sub ModifyPrice(ByVal plu_nPLU, ByVal Price)
+        Try
+            myConnection.Open()
+            myCommand = New SqlClient.SqlCommand("Update PLUPrice Set plpr_nPrice = @price Where plu_nplu = @plu and plpr_nPriceLevel = 1", myConnection)
+            myCommand.Parameters.AddWithValue("@price", Price)
+            myCommand.Parameters.AddWithValue("@plu", plu_nPLU)
+            ra = myCommand.ExecuteNonQuery
+            myConnection.Close()
+        Catch ex As Exception
+            MessageBox.Show("An error occured during Price modify.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        End Try
+        Err.Clear()
+        UpdateLog("Updating Price for PLU #: " & plu_nPLU & " to " & Price)
+    End Sub
+
+    Public Sub ModifyDesc(ByVal plu_nPLU, ByVal Desc)
+        Try
+            myConnection.Open()
+            myCommand = New SqlClient.SqlCommand("Update PLU Set plu_sDescription = @desc Where plu_nplu = @plu", myConnection)
+            myCommand.Parameters.AddWithValue("@desc", Desc)
+            myCommand.Parameters.AddWithValue("@plu", plu_nPLU)
+            ra = myCommand.ExecuteNonQuery
+            myConnection.Close()
+        Catch ex As Exception
+            MessageBox.Show("An error occured during Description modify.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        End Try
+        Err.Clear()
+        UpdateLog("Updating Description for PLU #: " & plu_nPLU & " to " & Desc)
     End Sub
 
 #End Region

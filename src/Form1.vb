@@ -43,6 +43,90 @@ Partial Public Class Form1
         Label167.Text = String.Format(Label167.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
     End Sub
 
+#Region "Store Coupons"
+
+    ''' <summary>
+    ''' The number in TextBox_CpnNumber when it is a coupon from 1 to 99, else 0.
+    ''' </summary>
+    Private Function CouponNumber() As Integer
+        Dim nCoupon As Integer
+        If Integer.TryParse(TextBox_CpnNumber.Text, nCoupon) AndAlso nCoupon >= 1 AndAlso nCoupon <= 99 Then
+            Return nCoupon
+        End If
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Looks up the coupon nStep from the one in TextBox_CpnNumber, staying within 1 to 99.
+    ''' </summary>
+    Private Sub LookUpCoupon(ByVal nStep As Integer)
+        Dim nCoupon As Integer = CouponNumber()
+        If nCoupon = 0 Then
+            TextBox_CPNStatus.Text = "Invalid"
+            Return
+        End If
+        nCoupon = Math.Min(99, Math.Max(1, nCoupon + nStep))
+        ' A read keeps its field as it was when no row comes back, so none is left from the last coupon.
+        nPrice = 0
+        Desc = ""
+        ntax1 = Nothing
+        nTax2 = Nothing
+        TextBox_CpnNumber.Text = nCoupon
+        GetPrice(nCoupon)
+        TextBox_CpnPrice.Text = ItemText
+        GetDesc(nCoupon)
+        TextBox_CpnDesc.Text = Desc
+        GetTax1(nCoupon)
+        rbStoreCpnPricingFdTxY.Checked = (ItemText = "True")
+        rbStoreCpnPricingFdTxN.Checked = Not rbStoreCpnPricingFdTxY.Checked
+        GetTax2(nCoupon)
+        rbStoreCpnPricingBvTxY.Checked = (ItemText = "True")
+        rbStoreCpnPricingBvTxN.Checked = Not rbStoreCpnPricingBvTxY.Checked
+        TextBox_CPNStatus.Text = "Found"
+    End Sub
+
+    Private Sub Button_CpnLookup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CpnLookup.Click
+        LookUpCoupon(0)
+    End Sub
+
+    Private Sub Button_CpnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CpnPrev.Click
+        LookUpCoupon(-1)
+    End Sub
+
+    Private Sub Button_CpnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CpnNext.Click
+        LookUpCoupon(1)
+    End Sub
+
+    ''' <summary>
+    ''' The beverage tax goes first, as ModifyBevTax clears tax 1, which ModifyTax then sets.
+    ''' </summary>
+    Private Sub Button_CpnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CpnUpdate.Click
+        Dim nCoupon As Integer = CouponNumber()
+        Dim nNewPrice As Decimal
+        If nCoupon = 0 OrElse Not Decimal.TryParse(TextBox_CpnPrice.Text, nNewPrice) Then
+            TextBox_CPNStatus.Text = "Invalid"
+            Return
+        End If
+        ModifyPrice(nCoupon, nNewPrice)
+        ModifyDesc(nCoupon, TextBox_CpnDesc.Text)
+        ModifyBevTax(nCoupon, rbStoreCpnPricingBvTxY.Checked)
+        ModifyTax(nCoupon, rbStoreCpnPricingFdTxY.Checked)
+        TextBox_CPNStatus.Text = "Updated"
+    End Sub
+
+    Private Sub Button_CpnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CpnClear.Click
+        TextBox_CpnNumber.Clear()
+        TextBox_CpnDesc.Clear()
+        TextBox_CpnPrice.Clear()
+        TextBox_CPNStatus.Clear()
+        rbStoreCpnPricingFdTxY.Checked = False
+        rbStoreCpnPricingFdTxN.Checked = False
+        rbStoreCpnPricingBvTxY.Checked = False
+        rbStoreCpnPricingBvTxN.Checked = False
+    End Sub
+
+#End Region
+
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
