@@ -43,6 +43,15 @@ Partial Public Class Form1
         Label167.Text = String.Format(Label167.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
     End Sub
 
+    ''' <summary>
+    ''' Both exit buttons ask first; the program ends when this, its main form, closes.
+    ''' </summary>
+    Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click, btExit.Click
+        If DialogExit.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Me.Close()
+        End If
+    End Sub
+
 #Region "Store Coupons"
 
     ''' <summary>

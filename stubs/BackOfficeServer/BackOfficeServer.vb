@@ -7,6 +7,7 @@ Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Text
+Imports Microsoft.Win32
 Imports Mono.Data.Sqlite
 
 Public Class BackOfficeServer
@@ -38,9 +39,14 @@ Public Class BackOfficeServer
         listener = New TcpListener(IPAddress.Loopback, port)
         listener.Start()
         Me.Port = CType(listener.LocalEndpoint, IPEndPoint).Port
-        Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Panasonic\CBO\Connections", "ConnectionString",
-            "Provider=SQLOLEDB;Server=127.0.0.1," & Me.Port & ";Database=" & Database & ";Trusted_Connection=No;UID=cbo;PWD=cbo")
-        Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Panasonic\CBO", "SMPVersion", "5.0")
+        ' Mono writes registry changes to disk seconds later unless flushed, and the program reads
+        ' them from another process as soon as this stand-in listens.
+        Using cbo As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\Panasonic\CBO"), connections As RegistryKey = cbo.CreateSubKey("Connections")
+            cbo.SetValue("SMPVersion", "5.0")
+            connections.SetValue("ConnectionString", "Provider=SQLOLEDB;Server=127.0.0.1," & Me.Port & ";Database=" & Database & ";Trusted_Connection=No;UID=cbo;PWD=cbo")
+            cbo.Flush()
+            connections.Flush()
+        End Using
         Dim acceptor As New Threading.Thread(AddressOf Accept)
         acceptor.IsBackground = True
         acceptor.Start()
