@@ -104,11 +104,12 @@ Partial Public Class Form1
 
         End With
 
-        'Add Controls To Form
         ' Under Mono an AutoSize form docks nothing and Maximized leaves the size as it is, so the
         ' form stops sizing itself and grows by the status bar, which docks below the exit buttons.
         Me.AutoSize = False
         Me.Height += StatusBar.Height
+
+        'Add Controls To Form
         Me.Controls.Add(StatusBar)
 
     End Sub

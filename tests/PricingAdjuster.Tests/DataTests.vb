@@ -73,14 +73,14 @@ Public Class DataTests
             form.ModifyTax(5, False)
             form.ModifyTaxRange(12, 14, True)
             form.ModifyTaxRange(18, 16, True)
-            form.ModifyBevTax(7, True)
+            form.ModifyBevTax(9, True)
             form.ModifyBevTaxRange(40, 41, True)
-            Assert.Equal({False, True, True, False, False, False, False}, {5, 12, 14, 16, 18, 7, 41}.Select(Function(plu) Tax(server, 1, plu)))
-            Assert.Equal({True, True, True}, {7, 40, 41}.Select(Function(plu) Tax(server, 2, plu)))
+            Assert.Equal({False, True, True, False, False, False, False}, {5, 12, 14, 16, 18, 9, 41}.Select(Function(plu) Tax(server, 1, plu)))
+            Assert.Equal({True, True, True}, {9, 40, 41}.Select(Function(plu) Tax(server, 2, plu)))
             Dim log As String = BackOffice.LogText()
             Assert.Contains("Updating Tax for PLU #: 5 to False", log)
             Assert.Contains("Updating Tax for PLU's from 12 to PLU's 14 to True", log)
-            Assert.Contains("Updating Beverage Tax for PLU #: 7 to True", log)
+            Assert.Contains("Updating Beverage Tax for PLU #: 9 to True", log)
             Assert.Contains("Updating Beverage Tax for PLU's from 40 to PLU's 41 to True", log)
         End Using
     End Sub
