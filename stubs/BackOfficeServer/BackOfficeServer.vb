@@ -99,10 +99,6 @@ Public Class BackOfficeServer
                             Dim parameters As New Dictionary(Of String, Object)
                             Dim statement As String = ReadRpc(message, parameters)
                             Send(stream, Execute(statement, parameters), packetSize)
-                        Case &H6 ' Attention
-                            Dim answer As New MemoryStream
-                            WriteDone(New BinaryWriter(answer), &H20, 0)
-                            Send(stream, answer.ToArray(), packetSize)
                     End Select
                 Loop
             End Using
