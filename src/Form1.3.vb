@@ -7,7 +7,9 @@ Partial Public Class Form1
 
 #Region "Function GetSmpConnectionString reads  the SMP Connection String from Registry and return as SQL server connection string"
     Function GetSmpConnectionString() As String
-        Dim SMPConString As String = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Panasonic\CBO\Connections", "ConnectionString", "").ToString
+        Dim SMPConString As String = Convert.ToString(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Panasonic\CBO\Connections", "ConnectionString", ""))
+        ' Without the key or its value there is nothing to turn, and the form still opens.
+        If SMPConString = "" Then Return ""
         Dim oleSMPConBuilder As System.Data.OleDb.OleDbConnectionStringBuilder
         Dim sqlSMPConBuilder As System.Data.SqlClient.SqlConnectionStringBuilder
 

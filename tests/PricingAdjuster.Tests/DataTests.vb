@@ -15,6 +15,8 @@ Public Class DataTests
             Assert.Equal("Data Source=127.0.0.1,1433;Initial Catalog=CBO;Integrated Security=False;User ID=u;Password=p", form.GetSmpConnectionString())
             Microsoft.Win32.Registry.SetValue(Connections, "ConnectionString", "Server=POS1;Database=Menu")
             Assert.Equal("Data Source=POS1;Initial Catalog=Menu", form.GetSmpConnectionString())
+            Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Panasonic\CBO\Connections")
+            Assert.Equal("", form.GetSmpConnectionString())
             For Each word As String In {"no", "FALSE", "0"}
                 Assert.False(form.YesNoAsBool(word))
             Next
