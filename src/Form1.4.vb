@@ -34,8 +34,8 @@ Partial Public Class Form1
 #Region "Retrieve Original Data"
 
     ''' <summary>
-    ''' Every read loop keeps only the last row returned; if no row comes back, the field keeps its
-    ''' value from any earlier call.
+    ''' Every read loop keeps only the last row returned. If no row comes back, the store, protocol
+    ''' and layout keep their values from any earlier call, and a PLU's reads find nothing.
     ''' </summary>
     Public Sub GetStoreID()
         Try
@@ -51,6 +51,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Store Number retrieval.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
     End Sub
@@ -84,6 +86,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Register Type retrieval.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
     End Sub
@@ -102,6 +106,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Layout retrieval.  The error message for Layout is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
     End Sub
@@ -119,6 +125,7 @@ Partial Public Class Form1
             pricecmd.Parameters.AddWithValue("@plu", plu_nPLU)
             Dim reader4 As SqlClient.SqlDataReader
             reader4 = pricecmd.ExecuteReader
+            nPrice = Nothing
             While reader4.Read
                 nPrice = reader4("plpr_nprice")
             End While
@@ -129,6 +136,8 @@ Partial Public Class Form1
             ItemText = Format(nPrice, "0.00")
         Catch ex As Exception
             MessageBox.Show("An error occured during Price retrieval.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
     End Sub
@@ -141,6 +150,7 @@ Partial Public Class Form1
             taxcmd.Parameters.AddWithValue("@plu", plu_nPLU)
             Dim reader5 As SqlClient.SqlDataReader
             reader5 = taxcmd.ExecuteReader
+            ntax1 = Nothing
             While reader5.Read
                 ntax1 = reader5("plu_bUseTax1")
             End While
@@ -158,6 +168,8 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             MessageBox.Show("An error occured during Tax 1 retrieval.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
     End Sub
@@ -169,6 +181,7 @@ Partial Public Class Form1
             tax2cmd.Parameters.AddWithValue("@plu", plu_nPLU)
             Dim reader6 As SqlClient.SqlDataReader
             reader6 = tax2cmd.ExecuteReader
+            nTax2 = Nothing
             While reader6.Read
                 nTax2 = reader6("plu_bUseTax2")
             End While
@@ -183,6 +196,8 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             MessageBox.Show("An error occured during Tax 2 retrieval.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
     End Sub
@@ -204,6 +219,7 @@ Partial Public Class Form1
                 Dim reader7 As SqlClient.SqlDataReader
 
                 reader7 = namecmd.ExecuteReader
+                nTandemPLU = DBNull.Value
 
                 While reader7.Read
                     nTandemPLU = reader7("plu_nTandemPLU")
@@ -231,14 +247,16 @@ Partial Public Class Form1
                 Dim reader8 As SqlClient.SqlDataReader
 
                 reader8 = namecmd2.ExecuteReader
+                nGroupID = DBNull.Value
 
                 While reader8.Read
                     nGroupID = reader8("tgp_nGroupID")
                 End While
                 reader8.Close()
 
-                ' On "7900" registers, no group ID sets ItemText to "True"; groups other than
-                ' empty, 0 and 1 leave it as it was.
+                ' On "7900" registers, any group other than empty, 0 and 1 sets ItemText to
+                ' "True".
+                ItemText = "True"
                 If nGroupID.ToString = "" Then
                     ItemText = "False"
                 End If
@@ -257,6 +275,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Bottle Deposit Retrieval.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
     End Sub
@@ -268,6 +288,7 @@ Partial Public Class Form1
             desccmd.Parameters.AddWithValue("@plu", plu_nPLU)
             Dim reader9 As SqlClient.SqlDataReader
             reader9 = desccmd.ExecuteReader
+            Desc = ""
             While reader9.Read
                 Desc = reader9("plu_sDescription").ToString
             End While
@@ -276,6 +297,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Description retrieval.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
     End Sub
@@ -296,6 +319,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Tax 1 modify.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
         ' This runs after the Try block, so the change is logged even when the update threw.
@@ -317,6 +342,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Tax 1 Range modify.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
         UpdateLog("Updating Tax for PLU's from " & plu_nPLUFirst & " to PLU's " & plu_nPLULast & " to " & Taxable)
@@ -341,6 +368,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Price modify.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
         UpdateLog("Updating Price for PLU #: " & plu_nPLU & " to " & Price)
@@ -356,6 +385,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Description modify.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
         UpdateLog("Updating Description for PLU #: " & plu_nPLU & " to " & Desc)
@@ -380,6 +411,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Bev Tax modify.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
         UpdateLog("Updating Beverage Tax for PLU #: " & plu_nPLU & " to " & Taxable)
@@ -404,6 +437,8 @@ Partial Public Class Form1
             myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("An error occured during Bev Tax Range modify.  The error message for PLU # " & plu_nPLU & " is: " & ex.Message)
+        Finally
+            myConnection.Close()
         End Try
         Err.Clear()
         UpdateLog("Updating Beverage Tax for PLU's from " & plu_nPLUFirst & " to PLU's " & plu_nPLULast & " to " & Taxable)

@@ -35,6 +35,7 @@ Public Class DataTests
             form.GetPrice(1002)
             form.GetTax1(1002)
             form.GetTax2(1002)
+            form.GetPrice(2000)
             Dim log As String = BackOffice.LogText()
             Assert.Contains("Original Price for PLU #: 1001 was 2.50", log)
             Assert.Contains("Original Tax1 for PLU #: 1001 was True", log)
@@ -42,6 +43,7 @@ Public Class DataTests
             Assert.Contains("Original Price for PLU #: 1002 was 1.79", log)
             Assert.Contains("Original Tax1 for PLU #: 1002 was False", log)
             Assert.Contains("Original Tax2 for PLU #: 1002 was True", log)
+            Assert.Contains("Original Price for PLU #: 2000 was 0.00", log)
         End Using
     End Sub
 
@@ -58,14 +60,14 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub BottleDepositOnA7900RegisterIsFalseForGroupsNoneZeroAndOne()
+    Public Sub BottleDepositOnA7900RegisterIsFalseOnlyForGroupsNoneZeroAndOne()
         Using server As BackOfficeServer = BackOffice.Start(), form As New Form1
             form.GetRegisterType()
-            For Each plu As Integer In {1004, 1003, 1001}
-                form.GetTax1(1001)
+            For Each plu As Integer In {1004, 1003, 1001, 1002}
+                form.GetTax1(plu)
                 form.GetBtlDep(plu)
             Next
-            Assert.Equal({"1004 was False", "1003 was False", "1001 was False"}, DepositLines())
+            Assert.Equal({"1004 was False", "1003 was False", "1001 was False", "1002 was True"}, DepositLines())
         End Using
     End Sub
 
