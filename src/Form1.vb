@@ -75,11 +75,8 @@ Partial Public Class Form1
             Return
         End If
         nCoupon = Math.Min(99, Math.Max(1, nCoupon + nStep))
-        ' A read keeps its field as it was when no row comes back, so none is left from the last coupon.
-        nPrice = 0
+        ' A read that fails keeps its field, so no description is left from the last coupon.
         Desc = ""
-        ntax1 = Nothing
-        nTax2 = Nothing
         TextBox_CpnNumber.Text = nCoupon
         GetPrice(nCoupon)
         TextBox_CpnPrice.Text = ItemText
