@@ -55,7 +55,7 @@ Partial Public Class Form1
     End Function
 
     'Logging Information End
-    Private Sub UpdateLog(ByVal strFileName As String)
+    Private Sub UpdateLog(ByVal strMessage As String)
         ' The True argument opens the file for appending, so every update logged under the same
         ' FileDate value goes into one file.
         Dim objStreamWriter As StreamWriter = _
@@ -64,7 +64,7 @@ Partial Public Class Form1
 
         'Write to the file:
 
-        objStreamWriter.WriteLine(Now & " - " & strFileName)
+        objStreamWriter.WriteLine(Now & " - " & strMessage)
 
         'Close the file:
 
