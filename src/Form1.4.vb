@@ -213,12 +213,12 @@ Partial Public Class Form1
 
             If RegisterType = "5500" Then
 
-                Dim namecmd As New SqlClient.SqlCommand("SELECT plu_nTandemPLU FROM PLU Where PLU_NPLU = @plu", myConnection)
-                namecmd.Parameters.AddWithValue("@plu", plu_nPLU)
+                Dim tandemcmd As New SqlClient.SqlCommand("SELECT plu_nTandemPLU FROM PLU Where PLU_NPLU = @plu", myConnection)
+                tandemcmd.Parameters.AddWithValue("@plu", plu_nPLU)
 
                 Dim reader7 As SqlClient.SqlDataReader
 
-                reader7 = namecmd.ExecuteReader
+                reader7 = tandemcmd.ExecuteReader
                 nTandemPLU = DBNull.Value
 
                 While reader7.Read
@@ -241,12 +241,12 @@ Partial Public Class Form1
 
             ElseIf RegisterType = "7900" Then
 
-                Dim namecmd2 As New SqlClient.SqlCommand("SELECT tgp_nGroupID FROM PLU Where PLU_NPLU = @plu", myConnection)
-                namecmd2.Parameters.AddWithValue("@plu", plu_nPLU)
+                Dim groupcmd As New SqlClient.SqlCommand("SELECT tgp_nGroupID FROM PLU Where PLU_NPLU = @plu", myConnection)
+                groupcmd.Parameters.AddWithValue("@plu", plu_nPLU)
 
                 Dim reader8 As SqlClient.SqlDataReader
 
-                reader8 = namecmd2.ExecuteReader
+                reader8 = groupcmd.ExecuteReader
                 nGroupID = DBNull.Value
 
                 While reader8.Read
