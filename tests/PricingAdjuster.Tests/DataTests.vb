@@ -1,5 +1,5 @@
 ''' <summary>
-''' The public data calls of Form1.4.vb against the back-office stand-in, read back from the
+''' The public data calls of Form1.Data.vb against the back-office stand-in, read back from the
 ''' program's log and the database.
 ''' </summary>
 Public Class DataTests
